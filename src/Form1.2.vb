@@ -44,7 +44,7 @@ Partial Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
-        con.ConnectionString = "Data Source=sql5046.site4now.net;Initial Catalog=YOUR_DATABASE;Persist Security Info=True;User ID=YOUR_USER_ID;Password=YOUR_PASSWORD"
+        con.ConnectionString = My.Settings.rayregdataConnectionString
         cmd.Connection = con
         Try
             con.Open()

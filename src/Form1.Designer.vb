@@ -61,7 +61,7 @@ Partial Class Form1
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.RegPermissionTextBox = New System.Windows.Forms.TextBox()
         Me.RegData2018BindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.QuarotixDataSet = New RenbeTro.quarotixDataSet()
+        Me.RayregdataDataSet = New RenbeTro.rayregdataDataSet()
         Me.RegOfflineExpCountTextBox = New System.Windows.Forms.TextBox()
         Me.RegOnlineExpDateDateTimePicker = New System.Windows.Forms.DateTimePicker()
         Me.RegWebSiteTextBox = New System.Windows.Forms.TextBox()
@@ -163,9 +163,9 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn59 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn60 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn61 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.LicenBank2018TableAdapter = New RenbeTro.quarotixDataSetTableAdapters.LicenBank2018TableAdapter()
-        Me.TableAdapterManager = New RenbeTro.quarotixDataSetTableAdapters.TableAdapterManager()
-        Me.RegData2018TableAdapter = New RenbeTro.quarotixDataSetTableAdapters.RegData2018TableAdapter()
+        Me.LicenBank2018TableAdapter = New RenbeTro.rayregdataDataSetTableAdapters.LicenBank2018TableAdapter()
+        Me.TableAdapterManager = New RenbeTro.rayregdataDataSetTableAdapters.TableAdapterManager()
+        Me.RegData2018TableAdapter = New RenbeTro.rayregdataDataSetTableAdapters.RegData2018TableAdapter()
         Me.SoftNameCmb = New System.Windows.Forms.ComboBox()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
         Me.Button16 = New System.Windows.Forms.Button()
@@ -188,7 +188,7 @@ Partial Class Form1
         Me.TabPage1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         CType(Me.RegData2018BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.QuarotixDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RayregdataDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabControl1.SuspendLayout()
         CType(Me.LicenBank2018BindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.LicenBank2018BindingNavigator.SuspendLayout()
@@ -849,12 +849,12 @@ Partial Class Form1
         'RegData2018BindingSource
         '
         Me.RegData2018BindingSource.DataMember = "RegData2018"
-        Me.RegData2018BindingSource.DataSource = Me.QuarotixDataSet
+        Me.RegData2018BindingSource.DataSource = Me.RayregdataDataSet
         '
-        'QuarotixDataSet
+        'RayregdataDataSet
         '
-        Me.QuarotixDataSet.DataSetName = "quarotixDataSet"
-        Me.QuarotixDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        Me.RayregdataDataSet.DataSetName = "rayregdataDataSet"
+        Me.RayregdataDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
         'RegOfflineExpCountTextBox
         '
@@ -1010,7 +1010,7 @@ Partial Class Form1
         'LicenBank2018BindingSource
         '
         Me.LicenBank2018BindingSource.DataMember = "LicenBank2018"
-        Me.LicenBank2018BindingSource.DataSource = Me.QuarotixDataSet
+        Me.LicenBank2018BindingSource.DataSource = Me.RayregdataDataSet
         '
         'BindingNavigatorCountItem
         '
@@ -1617,7 +1617,7 @@ Partial Class Form1
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
         Me.TableAdapterManager.LicenBank2018TableAdapter = Me.LicenBank2018TableAdapter
         Me.TableAdapterManager.RegData2018TableAdapter = Me.RegData2018TableAdapter
-        Me.TableAdapterManager.UpdateOrder = RenbeTro.quarotixDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager.UpdateOrder = RenbeTro.rayregdataDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'RegData2018TableAdapter
         '
@@ -1686,7 +1686,7 @@ Partial Class Form1
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
         CType(Me.RegData2018BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.QuarotixDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RayregdataDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabControl1.ResumeLayout(False)
         CType(Me.LicenBank2018BindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
         Me.LicenBank2018BindingNavigator.ResumeLayout(False)

@@ -37,16 +37,10 @@ Public Class StartTests
 
     <Fact>
     Public Sub StartChoosesTheProductThatAppNameDllNames()
-        Dim appName = Path.Combine(Path.GetDirectoryName(GetType(Form1).Assembly.Location), "AppName.dll")
+        Dim appName = Path.Combine(Folder, "AppName.dll")
         File.WriteAllText(appName, "ChequePulse" & vbCrLf & "setup 18.1" & vbCrLf)
         Try
-            Dim form = StartProgram(server.Connection)
-            Try
-                Assert.Equal("ChequePulse", OnForm(form, Function() form.SoftNameCmb.Text))
-                Assert.Contains("CP18", OnForm(form, Function() form.SystemCode.Text))
-            Finally
-                form.Invoke(Sub() form.Close())
-            End Try
+            Assert.Matches("^chosen: ChequePulse \S+CP18\S*RAY$", RunHelper(server.Connection).Trim())
         Finally
             File.Delete(appName)
         End Try

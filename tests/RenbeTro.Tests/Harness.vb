@@ -95,7 +95,27 @@ Public Module Harness
     End Function
 End Module
 
+''' <summary>A test of the program: it starts from no registrations on the shared server stand-in.</summary>
+Public MustInherit Class ProgramTest
+    Protected ReadOnly server As ServerFixture
+
+    Protected Sub New(server As ServerFixture)
+        Me.server = server
+        Query(server.Connection, "DELETE FROM RegData2018")
+    End Sub
+End Class
+
 Public Module Registrations
+
+    ''' <summary>Runs the test on the program's window, started as by StartProgram, and closes the window after.</summary>
+    Public Sub WithProgram(connection As String, test As Action(Of Form1))
+        Dim form = StartProgram(connection)
+        Try
+            test(form)
+        Finally
+            form.Invoke(Sub() form.Close())
+        End Try
+    End Sub
 
     ''' <summary>A free registration as the program saves one, stored on the server beforehand.</summary>
     Public Sub StoreFreeRegistration(connection As String, systemCode As String, product As String)
@@ -107,15 +127,12 @@ Public Module Registrations
 
     ''' <summary>The system code the program builds for this PC and the product.</summary>
     Public Function SystemCodeOf(connection As String, product As String) As String
-        Dim form = StartProgram(connection)
-        Try
-            Return OnForm(form, Function()
-                                    form.SoftNameCmb.Text = product
-                                    Return form.SystemCode.Text
-                                End Function)
-        Finally
-            form.Invoke(Sub() form.Close())
-        End Try
+        Dim code As String = Nothing
+        WithProgram(connection, Sub(form) code = OnForm(form, Function()
+                                                                  form.SoftNameCmb.Text = product
+                                                                  Return form.SystemCode.Text
+                                                              End Function))
+        Return code
     End Function
 End Module
 

@@ -2,37 +2,32 @@ Imports System.IO
 
 <Collection("Program")>
 Public Class StartTests
-    Private ReadOnly server As ServerFixture
+    Inherits ProgramTest
 
     Public Sub New(server As ServerFixture)
-        Me.server = server
-        Query(server.Connection, "DELETE FROM RegData2018")
+        MyBase.New(server)
     End Sub
 
     <Fact>
     Public Sub WindowOpensWhenTheServerCannotBeReached()
-        Dim form = StartProgram("Data Source=127.0.0.1,9;Connect Timeout=2;User ID=test;Password=test")
-        Try
-            Assert.Equal("DordaFen Software Solutions App_Registration", OnForm(form, Function() form.Text))
-            Assert.Equal({"DordaFen", "ChequePulse", "ChequePulseSE"}, form.SoftNameCmb.Items.Cast(Of String)())
-            Assert.Equal({"Free Register", "Register Full Version"}, From page As TabPage In form.TabControl1.TabPages Select page.Text)
-        Finally
-            form.Invoke(Sub() form.Close())
-        End Try
+        WithProgram("Data Source=127.0.0.1,9;Connect Timeout=2;User ID=test;Password=test",
+                    Sub(form)
+                        Assert.Equal("DordaFen Software Solutions App_Registration", OnForm(form, Function() form.Text))
+                        Assert.Equal({"DordaFen", "ChequePulse", "ChequePulseSE"}, form.SoftNameCmb.Items.Cast(Of String)())
+                        Assert.Equal({"Free Register", "Register Full Version"}, From page As TabPage In form.TabControl1.TabPages Select page.Text)
+                    End Sub)
     End Sub
 
     <Fact>
     Public Sub LoadFillsTheRegistrationsFromTheServer()
         StoreFreeRegistration(server.Connection, "SHOP-PC-1ABZ2RAY", "DordaFen")
-        Dim form = StartProgram(server.Connection)
-        Try
-            Dim row = OnForm(form, Function() form.RayregdataDataSet.RegData2018.Rows.Cast(Of DataRow)().Single())
-            Assert.Equal("SHOP-PC-1ABZ2RAY", row("RegSysID"))
-            Assert.Equal(Today.AddDays(100), row("RegOnlineExpDate"))
-            Assert.Equal(400L, row("RegOfflineExpCount"))
-        Finally
-            form.Invoke(Sub() form.Close())
-        End Try
+        WithProgram(server.Connection,
+                    Sub(form)
+                        Dim row = OnForm(form, Function() form.RayregdataDataSet.RegData2018.Rows.Cast(Of DataRow)().Single())
+                        Assert.Equal("SHOP-PC-1ABZ2RAY", row("RegSysID"))
+                        Assert.Equal(Today.AddDays(100), row("RegOnlineExpDate"))
+                        Assert.Equal(400L, row("RegOfflineExpCount"))
+                    End Sub)
     End Sub
 
     <Fact>

@@ -54,9 +54,10 @@ Namespace rayregdataDataSetTableAdapters
         End Function
 
         Friend Function Update(dataSet As rayregdataDataSet, state As DataViewRowState) As Integer
-            Dim rows = dataSet.Tables(tableName).Select("", "", state)
+            Dim table = dataSet.Tables(tableName)
+            Dim rows = table.Select("", "", state)
             If rows.Length = 0 Then Return 0
-            Return Commands(dataSet.Tables(tableName)).Update(rows)
+            Return Commands(table).Update(rows)
         End Function
 
         ' The adapter's SQL names every column of the table but the key, which the server numbers.

@@ -595,6 +595,7 @@ Partial Class Form1
         'FreeRegBtn
         '
         Me.FreeRegBtn.BackColor = System.Drawing.Color.Teal
+        Me.FreeRegBtn.Enabled = False
         Me.FreeRegBtn.FlatAppearance.BorderColor = System.Drawing.Color.Teal
         Me.FreeRegBtn.FlatAppearance.BorderSize = 0
         Me.FreeRegBtn.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Olive

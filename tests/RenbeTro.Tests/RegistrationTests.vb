@@ -35,14 +35,20 @@ Public Class RegistrationTests
     End Sub
 
     <Fact>
-    Public Sub FreeRegistrationWithoutMobileSavesNothing()
+    Public Sub FreeRegistrationWithoutAProductOrMobileSavesNothing()
         WithProgram(server.Connection,
                     Sub(form)
                         form.Invoke(Sub()
-                                        form.SoftNameCmb.Text = "DordaFen"
                                         form.FreeEmail.Text = "owner@shop.example"
                                         form.FreeBusinessName.Text = "Corner Shop"
                                         form.FreeCountry.Text = "Ireland"
+                                        form.FreeMob.Text = "087 123"
+                                    End Sub)
+                        Assert.False(OnForm(form, Function() form.FreeRegBtn.Enabled))
+
+                        form.Invoke(Sub()
+                                        form.SoftNameCmb.Text = "DordaFen"
+                                        form.FreeMob.Text = ""
                                     End Sub)
                         form.BeginInvoke(Sub() form.FreeRegBtn.PerformClick())
                         Assert.Equal(Required, AnswerMessageBox(form))
